@@ -1,0 +1,11 @@
+Public Class callcontrol
+
+    Private Sub UserControl_Loaded(sender As Object, e As RoutedEventArgs)
+        Try
+            ' An empty or unparseable mecolor throws here, which leaves the default fill.
+            Dim mycolor = CType(ColorConverter.ConvertFromString(My.Settings.mecolor), Color)
+            xcall.Fill = New SolidColorBrush(mycolor)
+        Catch
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,6 @@
+Public Class internetcontrol
+
+    Private Sub UserControl_Loaded(sender As Object, e As RoutedEventArgs)
+
+    End Sub
+End Class

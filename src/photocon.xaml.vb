@@ -1,0 +1,13 @@
+Imports System.Windows.Media.Animation
+
+Public Class photocon
+
+    Private Sub UserControl_Loaded(sender As Object, e As RoutedEventArgs)
+        ' An unparsable saved colour leaves the label's default foreground.
+        Try
+            Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
+            ps.Foreground = New SolidColorBrush(c1)
+        Catch
+        End Try
+    End Sub
+End Class

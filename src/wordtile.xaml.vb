@@ -1,0 +1,25 @@
+Imports System.Windows.Media.Animation
+
+''' <summary>
+''' The markup's x:Class names exceltile, so renaming this class means changing the XAML too.
+''' </summary>
+Public Class exceltile
+    Private Sub UserControl_Loaded(sender As Object, e As RoutedEventArgs)
+        Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
+        word.Fill = New SolidColorBrush(c1)
+        effect1.Fill = New SolidColorBrush(c1)
+        effect2.Fill = New SolidColorBrush(c1)
+        ' Re-reads the accent colour every second so all three rectangles follow a change while
+        ' shown.
+        Dim timer As New System.Windows.Threading.DispatcherTimer
+        AddHandler timer.Tick, AddressOf colortimer_Tick
+        timer.Interval = New TimeSpan(0, 0, 1)
+        timer.Start()
+    End Sub
+    Private Sub colortimer_Tick(sender As Object, e As EventArgs)
+        Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
+        word.Fill = New SolidColorBrush(c1)
+        effect1.Fill = New SolidColorBrush(c1)
+        effect2.Fill = New SolidColorBrush(c1)
+    End Sub
+End Class
