@@ -5,10 +5,13 @@ Imports System.Windows.Media.Animation
 ''' </summary>
 Public Class exceltile
     Private Sub UserControl_Loaded(sender As Object, e As RoutedEventArgs)
-        Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
-        word.Fill = New SolidColorBrush(c1)
-        effect1.Fill = New SolidColorBrush(c1)
-        effect2.Fill = New SolidColorBrush(c1)
+        Try
+            Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
+            word.Fill = New SolidColorBrush(c1)
+            effect1.Fill = New SolidColorBrush(c1)
+            effect2.Fill = New SolidColorBrush(c1)
+        Catch
+        End Try
         ' Re-reads the accent colour every second so all three rectangles follow a change while
         ' shown.
         Dim timer As New System.Windows.Threading.DispatcherTimer
@@ -17,9 +20,12 @@ Public Class exceltile
         timer.Start()
     End Sub
     Private Sub colortimer_Tick(sender As Object, e As EventArgs)
-        Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
-        word.Fill = New SolidColorBrush(c1)
-        effect1.Fill = New SolidColorBrush(c1)
-        effect2.Fill = New SolidColorBrush(c1)
+        Try
+            Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
+            word.Fill = New SolidColorBrush(c1)
+            effect1.Fill = New SolidColorBrush(c1)
+            effect2.Fill = New SolidColorBrush(c1)
+        Catch
+        End Try
     End Sub
 End Class
