@@ -144,6 +144,7 @@ Public Class WifiControl
 
 
     Private Sub refreshTimer_Tick(sender As Object, e As EventArgs) Handles refreshTimer.Tick
+        StatusText.Text = GetConnectedSSID()
     End Sub
 
     ' --- P/Invoke declarations ---
