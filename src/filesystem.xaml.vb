@@ -2,6 +2,8 @@ Imports System.Windows
 Imports System.Windows.Input
 
 Public Class filesystem
+    Private homelabels As UIElement()
+
     Private Sub Label_MouseDoubleClick(sender As Object, e As MouseButtonEventArgs)
         Me.Close()
     End Sub
@@ -9,6 +11,7 @@ Public Class filesystem
     Private Sub Window_Loaded(sender As Object, e As RoutedEventArgs)
         Me.Title = Environment.UserName
         Me.explorer_name.Content = "home"
+        homelabels = Me.menu.Children.Cast(Of UIElement).ToArray()
         ' "2" is converted to a number here, so with the nine panel labels this shows "7 folders".
         Me.foldercounter.Content = (Me.menu.Children.Count - "2") & " folders"
         Dim sysNotifyTimer = New System.Windows.Threading.DispatcherTimer
@@ -34,9 +37,11 @@ Public Class filesystem
     Private Sub Label_MouseDoubleClick_1(sender As Object, e As MouseButtonEventArgs)
         Me.Title = "documents"
         Me.explorer_name.Content = "documents"
-        ' This removes every label, including music and c:/, and nothing here restores them, so
-        ' the count below is always 0.
+        ' This removes every label, including music and c:/; home puts them back.
         Me.menu.Children.Clear()
+        For Each folder In New IO.DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)).GetDirectories()
+            Me.menu.Children.Add(New Label With {.Content = folder.Name})
+        Next
         Me.foldercounter.Content = (Me.menu.Children.Count) & " folders"
     End Sub
 
@@ -44,6 +49,9 @@ Public Class filesystem
         Me.Title = "music"
         Me.explorer_name.Content = "music"
         Me.menu.Children.Clear()
+        For Each song In New IO.DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.MyMusic)).GetFiles()
+            Me.menu.Children.Add(New Label With {.Content = song.Name})
+        Next
         Me.foldercounter.Content = (Me.menu.Children.Count()) & " songs"
     End Sub
 
@@ -76,6 +84,10 @@ Public Class filesystem
     Private Sub Label_MouseDoubleClick_4(sender As Object, e As MouseButtonEventArgs)
         Me.Title = Environment.UserName
         Me.explorer_name.Content = "home"
+        Me.menu.Children.Clear()
+        For Each homelabel In homelabels
+            Me.menu.Children.Add(homelabel)
+        Next
         Me.foldercounter.Content = (Me.menu.Children.Count - "2") & " folders"
     End Sub
 End Class
