@@ -12,6 +12,11 @@ Public Class xplorer
         Timer.Start()
     End Sub
 
+    Private Sub UserControl_Unloaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Unloaded
+        ' stop the timer so a removed control is not kept alive; the next load starts a new one
+        Timer.Stop()
+    End Sub
+
     Private Sub TimerTick(ByVal sender As Object, ByVal e As EventArgs)
         ' apply colors on every tick but catch errors if invalid color format
         UpdateColors()

@@ -80,9 +80,9 @@ Public Class WifiControl
     ''' returns "Unknown Network" and never throws.
     ''' </summary>
     Public Function GetConnectedSSID() As String
+        Dim clientHandle As IntPtr = IntPtr.Zero
         Try
             Dim negotiatedVersion As UInteger = 0
-            Dim clientHandle As IntPtr = IntPtr.Zero
 
             ' Version 2 is the requested client version. Any nonzero return is an error code.
             If WlanOpenHandle(2, IntPtr.Zero, negotiatedVersion, clientHandle) <> 0 Then
@@ -99,6 +99,7 @@ Public Class WifiControl
 
             ' No wireless interfaces means there is no SSID to read.
             If interfaceList.dwNumberOfItems = 0 Then
+                WlanFreeMemory(ppInterfaceList)
                 Return "Unknown Network"
             End If
 
@@ -111,6 +112,7 @@ Public Class WifiControl
             Dim wlanOpcodeValueType As Integer = 0
 
             If WlanQueryInterface(clientHandle, firstInterface.InterfaceGuid, wlan_intf_opcode_current_connection, IntPtr.Zero, dataSize, pData, wlanOpcodeValueType) <> 0 Then
+                WlanFreeMemory(ppInterfaceList)
                 Return "Unknown Network"
             End If
 
@@ -133,6 +135,9 @@ Public Class WifiControl
             Return ssidStr
         Catch
             Return "Unknown Network"
+        Finally
+            ' An opened client handle is closed on every path, so none pile up between ticks.
+            If clientHandle <> IntPtr.Zero Then WlanCloseHandle(clientHandle, IntPtr.Zero)
         End Try
     End Function
 
@@ -143,6 +148,10 @@ Public Class WifiControl
     End Sub
 
 
+    Private Sub UserControl_Unloaded(sender As Object, e As RoutedEventArgs) Handles Me.Unloaded
+        refreshTimer.Stop()
+    End Sub
+
     Private Sub refreshTimer_Tick(sender As Object, e As EventArgs) Handles refreshTimer.Tick
         StatusText.Text = GetConnectedSSID()
     End Sub
@@ -150,6 +159,10 @@ Public Class WifiControl
     ' --- P/Invoke declarations ---
     <DllImport("Wlanapi.dll")>
     Private Shared Function WlanOpenHandle(dwClientVersion As UInteger, pReserved As IntPtr, ByRef pdwNegotiatedVersion As UInteger, ByRef phClientHandle As IntPtr) As Integer
+    End Function
+
+    <DllImport("Wlanapi.dll")>
+    Private Shared Function WlanCloseHandle(hClientHandle As IntPtr, pReserved As IntPtr) As Integer
     End Function
 
     <DllImport("Wlanapi.dll")>

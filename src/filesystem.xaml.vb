@@ -18,6 +18,7 @@ Public Class filesystem
         AddHandler sysNotifyTimer.Tick, AddressOf sysNotifyTimer_Tick
         sysNotifyTimer.Interval = New TimeSpan(0, 0, 1)
         sysNotifyTimer.Start()
+        AddHandler Me.Closed, Sub() sysNotifyTimer.Stop()
     End Sub
 
     Private Sub sysNotifyTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)

@@ -20,6 +20,7 @@ Public Class mesocial
         ' within about a second.
         timer1month.Interval = New TimeSpan(0, 0, 1)
         timer1month.Start()
+        AddHandler Me.Unloaded, Sub() timer1month.Stop()
     End Sub
 
     ''' <summary>

@@ -15,6 +15,7 @@ Public Class onedrive
         AddHandler timer.Tick, AddressOf onedrivetimer_Tick
         timer.Interval = New TimeSpan(0, 0, 1)
         timer.Start()
+        AddHandler Me.Unloaded, Sub() timer.Stop()
     End Sub
     Private Sub onedrivetimer_Tick(sender As Object, e As EventArgs)
         Try

@@ -18,6 +18,7 @@ Public Class exceltile
         AddHandler timer.Tick, AddressOf colortimer_Tick
         timer.Interval = New TimeSpan(0, 0, 1)
         timer.Start()
+        AddHandler Me.Unloaded, Sub() timer.Stop()
     End Sub
     Private Sub colortimer_Tick(sender As Object, e As EventArgs)
         Try
