@@ -12,8 +12,8 @@ Public Class filesystem
         Me.Title = Environment.UserName
         Me.explorer_name.Content = "home"
         homelabels = Me.menu.Children.Cast(Of UIElement).ToArray()
-        ' "2" is converted to a number here, so with the nine panel labels this shows "7 folders".
-        Me.foldercounter.Content = (Me.menu.Children.Count - "2") & " folders"
+        ' With the nine panel labels this shows "7 folders".
+        Me.foldercounter.Content = (Me.menu.Children.Count - 2) & " folders"
         Dim sysNotifyTimer = New System.Windows.Threading.DispatcherTimer
         AddHandler sysNotifyTimer.Tick, AddressOf sysNotifyTimer_Tick
         sysNotifyTimer.Interval = New TimeSpan(0, 0, 1)
@@ -89,6 +89,6 @@ Public Class filesystem
         For Each homelabel In homelabels
             Me.menu.Children.Add(homelabel)
         Next
-        Me.foldercounter.Content = (Me.menu.Children.Count - "2") & " folders"
+        Me.foldercounter.Content = (Me.menu.Children.Count - 2) & " folders"
     End Sub
 End Class
