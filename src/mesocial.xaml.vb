@@ -14,13 +14,12 @@ Public Class mesocial
 
         End Try
 
-        Dim timer1month As New DispatcherTimer
-        AddHandler timer1month.Tick, AddressOf socialtimer_Tick
-        ' Despite the timer's name, it ticks every second. This makes a changed mecolor appear
-        ' within about a second.
-        timer1month.Interval = New TimeSpan(0, 0, 1)
-        timer1month.Start()
-        AddHandler Me.Unloaded, Sub() timer1month.Stop()
+        Dim socialtimer As New DispatcherTimer
+        AddHandler socialtimer.Tick, AddressOf socialtimer_Tick
+        ' It ticks every second, so a changed mecolor appears within about a second.
+        socialtimer.Interval = New TimeSpan(0, 0, 1)
+        socialtimer.Start()
+        AddHandler Me.Unloaded, Sub() socialtimer.Stop()
     End Sub
 
     ''' <summary>
