@@ -7,9 +7,9 @@ Public Class settingsx
         ' unchanged.
         Try
             Dim c1 As Color = ColorConverter.ConvertFromString(My.Settings.mecolor)
-            Dim c4 As Color = ColorConverter.ConvertFromString(My.Settings.backcolor)
+            Dim c2 As Color = ColorConverter.ConvertFromString(My.Settings.backcolor)
             xback.Fill = New SolidColorBrush(c1)
-            xfront.Fill = New SolidColorBrush(c4)
+            xfront.Fill = New SolidColorBrush(c2)
         Catch
         End Try
     End Sub
